@@ -1,0 +1,3 @@
+Public Class DialogAide1
+
+End Class

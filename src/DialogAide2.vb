@@ -1,0 +1,3 @@
+Public Class DialogAide2
+
+End Class

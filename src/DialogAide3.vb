@@ -1,0 +1,3 @@
+Public Class DialogAide3
+
+End Class

@@ -1,0 +1,3 @@
+Public Class DialogAide4
+
+End Class

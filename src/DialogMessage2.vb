@@ -1,0 +1,3 @@
+Public Class DialogMessage2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class DialogMessage3
+
+End Class

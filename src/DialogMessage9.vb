@@ -1,0 +1,3 @@
+Public Class DialogMessage9
+
+End Class
