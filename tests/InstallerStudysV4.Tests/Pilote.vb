@@ -47,7 +47,7 @@ Public Module Pilote
         AddHandler minuterie.Tick,
             Sub()
                 For Each boite As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If boite Is cible.FindForm() OrElse Not boite.Visible Then Continue For
+                    If Not boite.Modal OrElse Not boite.Visible Then Continue For
                     minuterie.Stop()
                     Dim message As FieldInfo = boite.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     vues.Add(If(message Is Nothing, boite.Name, CStr(message?.GetValue(boite))))
