@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ' La fenêtre, ses ressources et ses boutons d'aide, d'à propos et de fermeture.
 Public Class FenetreTests
 

@@ -50,7 +50,7 @@ Public Module Pilote
                     If Not boite.Modal OrElse Not boite.Visible Then Continue For
                     minuterie.Stop()
                     Dim message As FieldInfo = boite.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    vues.Add(If(message Is Nothing, boite.Name, CStr(message?.GetValue(boite))))
+                    vues.Add(If(message Is Nothing, boite.Name, CStr(message.GetValue(boite))))
                     aChaqueBoite?.Invoke(boite)
                     If boite.GetType().Name = "DialogForm" Then
                         ChoisirDossier(boite, dossiers.Dequeue())
