@@ -177,9 +177,9 @@ Public Class InstallerStudysV4
         'choix repertoire pour utilisation de ressources modèle.
 
         'Dossier template
-        cheminDefinitif = "C:\Users\" + nomUtilisateur + "\AppData\Roaming\Microsoft\Templates"
+        cheminDefinitif = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\Microsoft\Templates"
         'Dossier de démarrage de Word
-        adresseDossierStartUp = "C:\Users\" + nomUtilisateur + "\AppData\Roaming\Microsoft\Word\STARTUP"
+        adresseDossierStartUp = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\Microsoft\Word\STARTUP"
 
         'le nom de la version recherchée du modèle Studys et le nom de son modèle
         Dim versionSysteme As String = ""

@@ -10,9 +10,11 @@ Public Module Pilote
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "studys-" + Guid.NewGuid().ToString("N"))).FullName
     End Function
 
-    ' Chaque installation part d'un dossier de travail neuf (voir ../shared/mono-notes.md).
+    ' Chaque installation part d'un dossier de travail neuf (voir ../shared/mono-notes.md), avec un profil
+    ' (ApplicationData, que Mono lit dans XDG_CONFIG_HOME) qui n'est pas C:\Users\<nom de connexion>.
     Public Function OuvrirFenetre() As Global.InstallerStudysV4.InstallerStudysV4
         Environment.CurrentDirectory = NouveauDossier()
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Environment.CurrentDirectory, "profil"))
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim fenetre As New Global.InstallerStudysV4.InstallerStudysV4()
         fenetre.Show()
@@ -23,9 +25,9 @@ Public Module Pilote
         Return CType(fenetre.Controls.Find(nom, True)(0), T)
     End Function
 
-    ' Dossier Microsoft de l'utilisateur, tel que le code le nomme (C:\Users\...), sous le dossier de travail.
+    ' Dossier Microsoft du profil de l'utilisateur.
     Public Function DossierMicrosoft(ByVal ParamArray parties As String()) As String
-        Dim debut As String() = {Environment.CurrentDirectory, "C:", "Users", Environment.UserName, "AppData", "Roaming", "Microsoft"}
+        Dim debut As String() = {Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Microsoft"}
         Return Path.Combine(debut.Concat(parties).ToArray())
     End Function
 
