@@ -133,9 +133,6 @@ Public Class InstallerStudysV4
 
         FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
 
-        'RECUPERATION NOM UTILISATEUR
-        Dim nomUtilisateur As String
-
         '********************DOSSIER ENVIRONNEMENT TEMPORAIRE********************
 
         'Création dossier temporaire
@@ -171,8 +168,6 @@ Public Class InstallerStudysV4
 
         My.Computer.FileSystem.CreateDirectory(dossierTemp)
 
-
-        nomUtilisateur = System.Environment.UserName
 
         'choix repertoire pour utilisation de ressources modèle.
 
