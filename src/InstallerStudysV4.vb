@@ -31,12 +31,12 @@ Public Class InstallerStudysV4
         'LES MISES A JOUR EST SUREMENT PLUS A REALISER POUR LA CLASSE ADAPTATEUR
         'version actuelle 23-02-2021
 
-        Dim zipAdaptateur As String = "studys_adaptateur2007gr"
-        Dim exeAdaptateur As String = "studys_adaptateur2007GR.dotm"
-        Dim zipAdaptateur2 As String = "studys_adaptateur2010gr"
-        Dim exeAdaptateur2 As String = "studys_adaptateur2010GR.dotm"
-        Dim zipAdaptateur3 As String = "studys_adaptateur2016gr"
-        Dim exeAdaptateur3 As String = "studys_adaptateur2016GR.dotm"
+        Dim zipAdaptateur2007 As String = "studys_adaptateur2007gr"
+        Dim exeAdaptateur2007 As String = "studys_adaptateur2007GR.dotm"
+        Dim zipAdaptateur2010 As String = "studys_adaptateur2010gr"
+        Dim exeAdaptateur2010 As String = "studys_adaptateur2010GR.dotm"
+        Dim zipAdaptateur2016 As String = "studys_adaptateur2016gr"
+        Dim exeAdaptateur2016 As String = "studys_adaptateur2016GR.dotm"
 
         'WORD 2007 
         'ENFANT
@@ -77,8 +77,8 @@ Public Class InstallerStudysV4
         'WORD 2007
 
         'Synthèse vocale2
-        Dim telechargementEnfantSV22007 As String = "studys_primaire2007svgr2"
-        Dim exeEnfantSV22007 As String = "studys_primaire2007SVGR2.dotm"
+        Dim zipEnfantSV2_2007 As String = "studys_primaire2007svgr2"
+        Dim exeEnfantSV2_2007 As String = "studys_primaire2007SVGR2.dotm"
 
         'Synthèse vocale 2
 
@@ -91,12 +91,12 @@ Public Class InstallerStudysV4
         Dim exeEnfantSV2_2016 As String = "studys_primaire2016SVGR2.dotm"
 
         'Grand caractère
-        Dim zipCollegeSV1_2007 As String = "studys_college2007gr"
-        Dim exeCollegeSV1_2007 As String = "studys_college2007GR.dotm"
+        Dim zipCollegeGR2007 As String = "studys_college2007gr"
+        Dim exeCollegeGR2007 As String = "studys_college2007GR.dotm"
 
         'Grand caractère
-        Dim zipCollegeSV1_2010 As String = "studys_college2010gr"
-        Dim exeCollegeSV1_2010 As String = "studys_college2010GR.dotm"
+        Dim zipCollegeGR2010 As String = "studys_college2010gr"
+        Dim exeCollegeGR2010 As String = "studys_college2010GR.dotm"
 
         'Grand caractère
         Dim zipCollegeGR2016 As String = "studys_college2016gr"
@@ -104,14 +104,14 @@ Public Class InstallerStudysV4
 
 
         'Synthèse vocale 1
-        Dim zipCollegeSV1_2010SV1 As String = "studys_college2010svgr1"
-        Dim exeCollegeSV1_2010SV1 As String = "studys_college2010SVGR1.dotm"
-        Dim zipCollegeSV1_2016SV1 As String = "studys_college2016svgr1"
-        Dim exeCollegeSV1_2016SV1 As String = "studys_college2016SVGR1.dotm"
+        Dim zipCollegeSV1_2010 As String = "studys_college2010svgr1"
+        Dim exeCollegeSV1_2010 As String = "studys_college2010SVGR1.dotm"
+        Dim zipCollegeSV1_2016 As String = "studys_college2016svgr1"
+        Dim exeCollegeSV1_2016 As String = "studys_college2016SVGR1.dotm"
 
         'Synthèse vocale 2 
-        Dim telechargementCollegeSV22007 As String = "studys_college2007svgr2"
-        Dim exeCollegeSV22007 As String = "studys_college2007SVGR2.dotm"
+        Dim zipCollegeSV2_2007 As String = "studys_college2007svgr2"
+        Dim exeCollegeSV2_2007 As String = "studys_college2007SVGR2.dotm"
 
         Dim zipCollegeSV2_2010 As String = "studys_college2010svgr2"
         Dim exeCollegeSV2_2010 As String = "studys_college2010SVGR2.dotm"
@@ -241,8 +241,8 @@ Public Class InstallerStudysV4
 
             If (Word2007.Checked = True) Then
 
-                versionSysteme = telechargementEnfantSV22007
-                versionRecherche = exeEnfantSV22007
+                versionSysteme = zipEnfantSV2_2007
+                versionRecherche = exeEnfantSV2_2007
 
             End If
 
@@ -267,16 +267,16 @@ Public Class InstallerStudysV4
             'WORD 2007
             If (Word2007.Checked = True) Then
 
-                versionSysteme = zipCollegeSV1_2007
-                versionRecherche = exeCollegeSV1_2007
+                versionSysteme = zipCollegeGR2007
+                versionRecherche = exeCollegeGR2007
 
             End If
 
             'WOD 2010
             If (Word2010.Checked = True) Then
 
-                versionSysteme = zipCollegeSV1_2010
-                versionRecherche = exeCollegeSV1_2010
+                versionSysteme = zipCollegeGR2010
+                versionRecherche = exeCollegeGR2010
 
             End If
 
@@ -302,15 +302,15 @@ Public Class InstallerStudysV4
 
             If (Word2010.Checked = True) Then
 
-                versionSysteme = zipCollegeSV1_2010SV1
-                versionRecherche = exeCollegeSV1_2010SV1
+                versionSysteme = zipCollegeSV1_2010
+                versionRecherche = exeCollegeSV1_2010
 
             End If
 
             If (Word2013.Checked = True) Then
 
-                versionSysteme = zipCollegeSV1_2016SV1
-                versionRecherche = exeCollegeSV1_2016SV1
+                versionSysteme = zipCollegeSV1_2016
+                versionRecherche = exeCollegeSV1_2016
 
             End If
 
@@ -324,8 +324,8 @@ Public Class InstallerStudysV4
 
             If (Word2007.Checked = True) Then
 
-                versionSysteme = telechargementCollegeSV22007
-                versionRecherche = exeCollegeSV22007
+                versionSysteme = zipCollegeSV2_2007
+                versionRecherche = exeCollegeSV2_2007
 
             End If
 
@@ -353,22 +353,22 @@ Public Class InstallerStudysV4
 
             If (Word2007.Checked = True) Then
 
-                versionSysteme = zipAdaptateur
-                versionRecherche = exeAdaptateur
+                versionSysteme = zipAdaptateur2007
+                versionRecherche = exeAdaptateur2007
 
             End If
 
             If (Word2010.Checked = True) Then
 
-                versionSysteme = zipAdaptateur2
-                versionRecherche = exeAdaptateur2
+                versionSysteme = zipAdaptateur2010
+                versionRecherche = exeAdaptateur2010
 
             End If
 
             If (Word2013.Checked = True) Then
 
-                versionSysteme = zipAdaptateur3
-                versionRecherche = exeAdaptateur3
+                versionSysteme = zipAdaptateur2016
+                versionRecherche = exeAdaptateur2016
 
             End If
 
