@@ -123,7 +123,7 @@ Public Class InstallerStudysV4
 
         Dim i As Integer
         Dim exeTemp As String
-        Dim router As String
+        Dim dossierApplication As String
 
         'DOSSIERS TELECHARGEMENT
 
@@ -148,13 +148,13 @@ Public Class InstallerStudysV4
 
         exeTemp = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
 
-        'determine la position de la louange dossier sur exeTemp
+        'détermine la position du premier \ dans exeTemp
         i = exeTemp.IndexOf("\")
 
         'Supprimer la partie file:\\ de exeTemp
-        router = Mid(exeTemp, i + 2, Len(exeTemp))
+        dossierApplication = Mid(exeTemp, i + 2, Len(exeTemp))
 
-        dossierTemp = router + "\Temp"
+        dossierTemp = dossierApplication + "\Temp"
 
         dossierRecherche = ""
 
@@ -674,16 +674,16 @@ fin:
 
     Private Function download(ByVal adresse As String, ByVal depot As String) As Boolean
 
-        Dim FTPClient As New WebClient
+        Dim clientWeb As New WebClient
 
         Try
 
             fichierTelecharge = False
             fileCompleted = False
 
-            AddHandler FTPClient.DownloadProgressChanged, AddressOf downloadFile_ProgressChanged
-            AddHandler FTPClient.DownloadFileCompleted, AddressOf downloadFile_Completed
-            FTPClient.DownloadFileAsync(New System.Uri(adresse), depot)
+            AddHandler clientWeb.DownloadProgressChanged, AddressOf downloadFile_ProgressChanged
+            AddHandler clientWeb.DownloadFileCompleted, AddressOf downloadFile_Completed
+            clientWeb.DownloadFileAsync(New System.Uri(adresse), depot)
 
             While Not fileCompleted
                 System.Windows.Forms.Application.DoEvents()
@@ -702,8 +702,8 @@ fin:
             End If
 
 
-            FTPClient.Dispose()
-            FTPClient = Nothing
+            clientWeb.Dispose()
+            clientWeb = Nothing
 
         Catch ex As Exception
 
@@ -712,8 +712,8 @@ fin:
             supprimerRepertoire(depot)
             download = False
             ProgressBar1.Value = 0
-            FTPClient.Dispose()
-            FTPClient = Nothing
+            clientWeb.Dispose()
+            clientWeb = Nothing
 
         End Try
     End Function
