@@ -138,7 +138,7 @@ Public Class InstallerStudysV4
         'Création dossier temporaire
         'Impossibilité de le faire avec system.environement.specialfolder.startmenu parce qu'il n'y a aucune autorisation 
         'on le fait dans le dossier de démarrage de l'ordinateur (le dossier d'installation)
-        Dim dossierTemp, chemin, cheminTemp As String
+        Dim dossierTemp, cheminTemp As String
 
         'Dossier rechercher de la version choisi par l'utilisateur dans les versions 
         Dim cheminDefinitif, dossierRecherche As String
